@@ -359,6 +359,10 @@ Public Class Main
         Call reset_all()
         Call reset_RadioButtons()
         Call set_labels_metric()
+        ' Checking the buttons raises no Click, so what their handlers set is brought back here.
+        Call SetATU()
+        Cylinders = 1
+        Me.GroupBox_Manifold.Enabled = False
         ' Reset returns to metric, so the imperial-only working pressure is cleared and disabled.
         Me.TextBox_CylinderWorkingPressure.Text = ""
         Me.Caption_CylinderWorkingPressure.Enabled = False
