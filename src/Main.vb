@@ -122,7 +122,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 3 and 30kg", "Cylinder weight value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderWeight.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_CylinderWeight.Text < 3) Or Val(TextBox_CylinderWeight.Text > 30) Then
+            ElseIf Val(TextBox_CylinderWeight.Text) < 3 Or Val(TextBox_CylinderWeight.Text) > 30 Then
                 MessageBox.Show("Enter a value between 3 and 30kg", "Cylinder weight value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderWeight.Focus()
                 Me.TextBox_CylinderWeight.SelectAll()
@@ -133,7 +133,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 6 and 66lbs", "Cylinder weight value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderWeight.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_CylinderWeight.Text < 6) Or Val(TextBox_CylinderWeight.Text > 66) Then
+            ElseIf Val(TextBox_CylinderWeight.Text) < 6 Or Val(TextBox_CylinderWeight.Text) > 66 Then
                 MessageBox.Show("Enter a value between 6 and 66lbs", "Cylinder weight value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderWeight.Focus()
                 Me.TextBox_CylinderWeight.SelectAll()
@@ -148,7 +148,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 3 and 30 litres", "Cylinder capacity value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderCapacity.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_CylinderCapacity.Text < 3) Or Val(TextBox_CylinderCapacity.Text > 30) Then
+            ElseIf Val(TextBox_CylinderCapacity.Text) < 3 Or Val(TextBox_CylinderCapacity.Text) > 30 Then
                 MessageBox.Show("Enter a value between 3 and 30 litres", "Cylinder capacity value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderCapacity.Focus()
                 Me.TextBox_CylinderCapacity.SelectAll()
@@ -159,7 +159,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 20 and 120 cubic feet", "Cylinder capacity value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderCapacity.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_CylinderCapacity.Text < 20) Or Val(TextBox_CylinderCapacity.Text > 120) Then
+            ElseIf Val(TextBox_CylinderCapacity.Text) < 20 Or Val(TextBox_CylinderCapacity.Text) > 120 Then
                 MessageBox.Show("Enter a value between 20 and 120 cubic feet", "Cylinder capacity value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderCapacity.Focus()
                 Me.TextBox_CylinderCapacity.SelectAll()
@@ -174,7 +174,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 2000 and 4000 psig", "Cylinder's working pressure value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderWorkingPressure.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_CylinderWorkingPressure.Text < 2000) Or Val(TextBox_CylinderWorkingPressure.Text > 4000) Then
+            ElseIf Val(TextBox_CylinderWorkingPressure.Text) < 2000 Or Val(TextBox_CylinderWorkingPressure.Text) > 4000 Then
                 MessageBox.Show("Enter a value between 2000 and 4000 psig", "Cylinder's working pressure value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_CylinderWorkingPressure.Focus()
                 Me.TextBox_CylinderWorkingPressure.SelectAll()
@@ -189,7 +189,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 50 and 310 bar", "Start pressure value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_StartPressure.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_StartPressure.Text < 50) Or Val(TextBox_StartPressure.Text > 310) Then
+            ElseIf Val(TextBox_StartPressure.Text) < 50 Or Val(TextBox_StartPressure.Text) > 310 Then
                 MessageBox.Show("Enter a value between 50 and 310 bar", "Start pressure value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_StartPressure.Focus()
                 Me.TextBox_StartPressure.SelectAll()
@@ -200,7 +200,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 700 and 4500 psi", "Start pressure value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_StartPressure.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_StartPressure.Text < 700) Or Val(TextBox_StartPressure.Text > 4500) Then
+            ElseIf Val(TextBox_StartPressure.Text) < 700 Or Val(TextBox_StartPressure.Text) > 4500 Then
                 MessageBox.Show("Enter a value between 700 and 4500 psi", "Start pressure value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_StartPressure.Focus()
                 Me.TextBox_StartPressure.SelectAll()
@@ -216,7 +216,7 @@ Public Class Main
                 MessageBox.Show("Enter an End pressure less than the Start pressure", "End pressure value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_EndPressure.Focus()
                 Exit Sub
-            ElseIf (Val(TextBox_EndPressure.Text < 1) Or Val(TextBox_EndPressure.Text) >= Val(TextBox_StartPressure.Text)) Then
+            ElseIf (Val(TextBox_EndPressure.Text) < 1 Or Val(TextBox_EndPressure.Text) >= Val(TextBox_StartPressure.Text)) Then
                 MessageBox.Show("Enter an End pressure less than the Start pressure", "End pressure value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_EndPressure.Focus()
                 Me.TextBox_EndPressure.SelectAll()
@@ -227,7 +227,7 @@ Public Class Main
                 MessageBox.Show("Enter a value for the End pressure less than Start pressure", "End pressure value not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_EndPressure.Focus()
                 Exit Sub
-            ElseIf (Val(TextBox_EndPressure.Text < 14.7) Or Val(TextBox_EndPressure.Text) >= Val(TextBox_StartPressure.Text)) Then
+            ElseIf (Val(TextBox_EndPressure.Text) < 14.7 Or Val(TextBox_EndPressure.Text) >= Val(TextBox_StartPressure.Text)) Then
                 MessageBox.Show("Enter an End pressure less than the Start pressure", "End pressure value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_EndPressure.Focus()
                 Me.TextBox_EndPressure.SelectAll()
@@ -241,7 +241,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 0.5kg and 1.5kg", "Valve weight not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_ValveWeight.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_ValveWeight.Text < 0.5) Or Val(TextBox_ValveWeight.Text > 1.5) Then
+            ElseIf Val(TextBox_ValveWeight.Text) < 0.5 Or Val(TextBox_ValveWeight.Text) > 1.5 Then
                 MessageBox.Show("Enter a value between 0.5kg and 1.5kg", "Valve weight value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_ValveWeight.Focus()
                 Me.TextBox_ValveWeight.SelectAll()
@@ -252,7 +252,7 @@ Public Class Main
                 MessageBox.Show("Enter a value between 1lb and 3.5lbs", "Valve weight not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_ValveWeight.Focus()
                 Exit Sub
-            ElseIf Val(TextBox_ValveWeight.Text < 1) Or Val(TextBox_ValveWeight.Text > 3.5) Then
+            ElseIf Val(TextBox_ValveWeight.Text) < 1 Or Val(TextBox_ValveWeight.Text) > 3.5 Then
                 MessageBox.Show("Enter a value between 1lb and 3.5lbs", "Valve weight value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Me.TextBox_ValveWeight.Focus()
                 Me.TextBox_ValveWeight.SelectAll()
@@ -269,7 +269,7 @@ Public Class Main
                     MessageBox.Show("Enter a value between 0.5kg and 2.5kg", "Manifold weight not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Me.TextBox_ManifoldWeight.Focus()
                     Exit Sub
-                ElseIf Val(TextBox_ManifoldWeight.Text < 0.5) Or Val(TextBox_ManifoldWeight.Text > 2.5) Then
+                ElseIf Val(TextBox_ManifoldWeight.Text) < 0.5 Or Val(TextBox_ManifoldWeight.Text) > 2.5 Then
                     MessageBox.Show("Enter a value between 0.5kg and 2.5kg", "Manifold weight value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Me.TextBox_ManifoldWeight.Focus()
                     Me.TextBox_ManifoldWeight.SelectAll()
@@ -282,7 +282,7 @@ Public Class Main
                     MessageBox.Show("Enter a value between 1lb and 5.0lbs", "Manifold weight not entered", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Me.TextBox_ManifoldWeight.Focus()
                     Exit Sub
-                ElseIf Val(TextBox_ManifoldWeight.Text < 1) Or Val(TextBox_ManifoldWeight.Text > 5) Then
+                ElseIf Val(TextBox_ManifoldWeight.Text) < 1 Or Val(TextBox_ManifoldWeight.Text) > 5 Then
                     MessageBox.Show("Enter a value between 1lb and 5.0lbs", "Manifold weight value incorrect", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Me.TextBox_ManifoldWeight.Focus()
                     Me.TextBox_ManifoldWeight.SelectAll()

@@ -77,6 +77,31 @@ Public Class MainTests
         Assert.Equal("", form.Result_BuoyancyStart.Text)
     End Sub
 
+    ''' <summary>
+    ''' A decimal point alone, which each weight and capacity box lets through, is out of range.
+    ''' </summary>
+    <Fact>
+    Sub APointAloneIsOutOfRangeInBothUnits()
+        Dim form As Main = StartMain()
+        UserClick(form.RadioButton_Twin)
+        UserClick(form.RadioButton_ManifoldYes)
+        Dim boxes As TextBox() = {form.TextBox_CylinderWeight, form.TextBox_CylinderCapacity, form.TextBox_StartPressure,
+                                  form.TextBox_EndPressure, form.TextBox_ValveWeight, form.TextBox_ManifoldWeight}
+
+        For Each units As String() In {New String() {"14.5", "12", "200", "50", "0.7", "1"}, New String() {"31.4", "80", "3000", "500", "1.5", "2"}}
+            If units(0) = "31.4" Then UserClick(form.RadioButton_Imperial)
+            For Each i As Integer In {0, 1, 4, 5}
+                For j As Integer = 0 To 5
+                    boxes(j).Text = units(j)
+                Next
+                boxes(i).Clear()
+                TypeInto(boxes(i), ".")
+                Assert.EndsWith("value incorrect", ClickForBox(AddressOf form.Button_Calculate.PerformClick))
+                Assert.Same(boxes(i), form.ActiveControl)
+            Next
+        Next
+    End Sub
+
     <Fact>
     Sub KeyPressFiltersRefuseLettersAndExtraPoints()
         Dim form As Main = StartMain()
