@@ -227,27 +227,25 @@ Module Reset
     ''' gravity.
     ''' </summary>
     Sub SetATU()
-        Dim metric, imperial, salt, fresh As Boolean
+        Dim metricSalt, imperialSalt, imperialFresh, metricFresh As Boolean
 
-        metric = Main.RadioButton_Metric.Checked And Main.RadioButton_Salt.Checked
-        imperial = Main.RadioButton_Imperial.Checked And Main.RadioButton_Salt.Checked
-        ' The flag called fresh means metric with fresh water, and the flag called salt means
-        ' imperial with fresh water.
-        fresh = Main.RadioButton_Metric.Checked And Main.RadioButton_Fresh.Checked
-        salt = Main.RadioButton_Imperial.Checked And Main.RadioButton_Fresh.Checked
+        metricSalt = Main.RadioButton_Metric.Checked And Main.RadioButton_Salt.Checked
+        imperialSalt = Main.RadioButton_Imperial.Checked And Main.RadioButton_Salt.Checked
+        metricFresh = Main.RadioButton_Metric.Checked And Main.RadioButton_Fresh.Checked
+        imperialFresh = Main.RadioButton_Imperial.Checked And Main.RadioButton_Fresh.Checked
 
         ' Salt water takes 10 m or 33 ft per atmosphere, and fresh water takes 10.3 m or 34 ft. If
         ' no pair matches, ATU keeps its last value.
-        If metric = True Then
+        If metricSalt = True Then
             ATU = 10.0
             Main.Label_SG.Text = "1.03"
-        ElseIf imperial = True Then
+        ElseIf imperialSalt = True Then
             ATU = 33.0
             Main.Label_SG.Text = "1.03"
-        ElseIf fresh = True Then
+        ElseIf metricFresh = True Then
             ATU = 10.3
             Main.Label_SG.Text = "1.0"
-        ElseIf salt = True Then
+        ElseIf imperialFresh = True Then
             ATU = 34.0
             Main.Label_SG.Text = "1.0"
         End If
@@ -260,24 +258,23 @@ Module Reset
     ''' matches, the last value stays.
     ''' </summary>
     Sub SetMetalDensity()
-        Dim metric, imperial, steel, aluminium As Boolean
+        Dim metricSteel, imperialSteel, imperialAluminium, metricAluminium As Boolean
 
-        metric = Main.RadioButton_Metric.Checked And Main.RadioButton_Steel.Checked
-        imperial = Main.RadioButton_Imperial.Checked And Main.RadioButton_Steel.Checked
-        ' The flag called steel means imperial aluminium, at 168.5 lb per cubic foot.
-        aluminium = Main.RadioButton_Metric.Checked And Main.RadioButton_Aluminium.Checked
-        steel = Main.RadioButton_Imperial.Checked And Main.RadioButton_Aluminium.Checked
+        metricSteel = Main.RadioButton_Metric.Checked And Main.RadioButton_Steel.Checked
+        imperialSteel = Main.RadioButton_Imperial.Checked And Main.RadioButton_Steel.Checked
+        metricAluminium = Main.RadioButton_Metric.Checked And Main.RadioButton_Aluminium.Checked
+        imperialAluminium = Main.RadioButton_Imperial.Checked And Main.RadioButton_Aluminium.Checked
 
-        If metric = True Then
+        If metricSteel = True Then
             MetalDensity = 7.85
 
-        ElseIf aluminium = True Then
+        ElseIf metricAluminium = True Then
             MetalDensity = 2.7
 
-        ElseIf imperial = True Then
+        ElseIf imperialSteel = True Then
             MetalDensity = 490.0
 
-        ElseIf steel = True Then
+        ElseIf imperialAluminium = True Then
             MetalDensity = 168.5
 
         End If
