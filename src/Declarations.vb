@@ -1,14 +1,14 @@
 Option Strict On
 
 
+''' <summary>
+''' Module-wide state shared by every calculation. Units follow the metric or imperial choice,
+''' so MetalDensity is 7.85 for steel in metric but 490 in imperial.
+''' </summary>
 Module Declarations
 
 
-    Public ATU As Single ' rate of change of pressure with depth
-    ''' <summary>
-    ''' Module-wide state shared by every calculation. Units follow the metric or imperial choice,
-    ''' so MetalDensity is 7.85 for steel in metric but 490 in imperial.
-    ''' </summary>
+    Public ATU As Single ' depth of water per atmosphere of pressure
     Public MetalDensity As Single
     Public AirDensity As Single
     Public WaterSG As Single
@@ -26,9 +26,7 @@ Module Declarations
     Public WeightValve As Single
     Public WeightManifold As Single
 
-    ''' <summary>
-    ''' The values below are derived, so they hold whatever the last calculation stored.
-    ''' </summary>
+    ' The values below are derived, so they hold whatever the last calculation stored.
     Public WeightEmptyTotal As Single
     Public CapacityEmptyMetricTotal As Single
     Public CapacityFullImperialTotal As Single
@@ -46,8 +44,6 @@ Module Declarations
     Public BuoyancyEmpty As Single
     Public AmountOfGasUsed As Single
     Public WeightOfGasUsed As Single
-
-    Public temp1 As Single
 
 
 End Module

@@ -166,7 +166,7 @@ Public Class Main
                 Exit Sub
             End If
         End If
-        ' Cylinder wotking pressure
+        ' Cylinder working pressure
         If Me.RadioButton_Metric.Checked = False Then
             ' Working pressure is checked only in imperial units. Metric mode clears and disables
             ' the box, so CylinderWorkPressure is read as zero there.
