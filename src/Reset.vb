@@ -12,12 +12,7 @@ Module Reset
     ''' </summary>
     Sub ResetColours()
 
-        ' Clearing gui later only drops this local reference; the form and its controls stay as
-        ' they are.
-        Dim gui As Main = Main
-
-
-        With gui
+        With Main
             .Result_ValveManifoldWeight.ForeColor = SystemColors.ControlText
             .Result_TotalGas.ForeColor = SystemColors.ControlText
             .Result_WeightGas.ForeColor = SystemColors.ControlText
@@ -32,8 +27,6 @@ Module Reset
 
         End With
 
-        gui = Nothing
-
     End Sub
 
     ''' <summary>
@@ -42,9 +35,7 @@ Module Reset
     ''' </summary>
     Sub SetWater()
 
-        Dim gui As Main = Main
-
-        With gui
+        With Main
             .Result_BuoyancyStart.ForeColor = Color.DarkGray
             .Result_BuoyancyEnd.ForeColor = Color.DarkGray
             .Result_BuoyancySafetyStop.ForeColor = Color.DarkGray
@@ -52,15 +43,11 @@ Module Reset
 
         End With
 
-        gui = Nothing
-
     End Sub
 
     Sub SetMetal()
 
-        Dim gui As Main = Main
-
-        With gui
+        With Main
             .Result_WeightTotalAir.ForeColor = Color.DarkGray
             .Result_BuoyancyStart.ForeColor = Color.DarkGray
             .Result_BuoyancyEnd.ForeColor = Color.DarkGray
@@ -69,8 +56,6 @@ Module Reset
 
         End With
 
-        gui = Nothing
-
     End Sub
 
     ''' <summary>
@@ -78,9 +63,7 @@ Module Reset
     ''' </summary>
     Sub SetConfig()
 
-        Dim gui As Main = Main
-
-        With gui
+        With Main
             .Result_ValveManifoldWeight.ForeColor = Color.DarkGray
             .Result_TotalGas.ForeColor = Color.DarkGray
             .Result_WeightGas.ForeColor = Color.DarkGray
@@ -94,23 +77,17 @@ Module Reset
             .Result_ExtraLead.ForeColor = Color.DarkGray
         End With
 
-        gui = Nothing
-
     End Sub
 
     Sub reset_RadioButtons()
 
-        Dim gui As Main = Main
-
-        With gui
+        With Main
             .RadioButton_Metric.Checked = True
             .RadioButton_Salt.Checked = True
             .RadioButton_Single.Checked = True
             .RadioButton_Steel.Checked = True
             .RadioButton_ManifoldNo.Checked = True
         End With
-
-        gui = Nothing
 
     End Sub
 
@@ -120,9 +97,7 @@ Module Reset
     ''' </summary>
     Sub reset_all()
 
-        Dim gui As Main = Main
-
-        With gui
+        With Main
             .TextBox_CylinderWeight.Text = ""
             .TextBox_CylinderCapacity.Text = ""
             .TextBox_CylinderWorkingPressure.Text = ""
@@ -146,16 +121,12 @@ Module Reset
         End With
 
         CalculateClick = False
-        gui = Nothing
 
     End Sub
 
     Sub set_labels_metric()
 
-        Dim gui As Main = Main
-
-
-        With gui
+        With Main
             .Label_CylinderWeight.Text = "kg"
             .Label_CylinderCapacity.Text = "litres"
             ' Metric pressure needs no unit here, so this label is left blank.
@@ -181,18 +152,11 @@ Module Reset
             .Label_ExtraLead.Text = "kg"
         End With
 
-        gui = Nothing
-
-        Exit Sub
-
     End Sub
 
     Sub set_labels_imperial()
 
-        Dim gui As Main = Main
-
-
-        With gui
+        With Main
             .Label_CylinderWeight.Text = "lbs"
             .Label_CylinderCapacity.Text = "cu. ft."
             .Label_CylinderWorkingPressure.Text = "psig"
@@ -215,10 +179,6 @@ Module Reset
             .Label_ExtraLead.Text = "lbs"
 
         End With
-
-        gui = Nothing
-
-        Exit Sub
 
     End Sub
 
@@ -249,8 +209,6 @@ Module Reset
             ATU = 34.0
             Main.Label_SG.Text = "1.0"
         End If
-
-        Exit Sub
     End Sub
 
     ''' <summary>
@@ -278,7 +236,6 @@ Module Reset
             MetalDensity = 168.5
 
         End If
-        Exit Sub
     End Sub
 
 End Module
