@@ -43,7 +43,7 @@ Public Class Main
         e.Handled = True
     End Sub
 
-    Private Sub TextBox_CylinderWorkingPressure_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_CylinderWorkingPressure.KeyPress
+    Private Sub TextBox_CylinderWorkingPressure_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_CylinderWorkingPressure.KeyPress
         ' Pressures are whole numbers only, so no decimal point is accepted.
         If Not Char.IsDigit(e.KeyChar) And Not _
             Char.IsControl(e.KeyChar) Then e.Handled = True
@@ -73,13 +73,13 @@ Public Class Main
 #End Region
 
 #Region "Main Textbox Click Events"
-    Private Sub TextBox_CylinderWeightMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_CylinderWeight.Click
+    Private Sub TextBox_CylinderWeight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_CylinderWeight.Click
         ' Selecting the whole value on click lets typing replace it. With MaxLength of 3 or 4, a
         ' full box would otherwise refuse extra keys.
         TextBox_CylinderWeight.SelectAll()
     End Sub
 
-    Private Sub TextBox_CylinderCapacityMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_CylinderCapacity.Click
+    Private Sub TextBox_CylinderCapacity_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_CylinderCapacity.Click
         TextBox_CylinderCapacity.SelectAll()
     End Sub
 
@@ -87,19 +87,19 @@ Public Class Main
         TextBox_CylinderWorkingPressure.SelectAll()
     End Sub
 
-    Private Sub TextBox_StartPressureMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_StartPressure.Click
+    Private Sub TextBox_StartPressure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_StartPressure.Click
         TextBox_StartPressure.SelectAll()
     End Sub
 
-    Private Sub TextBox_EndPressureMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_EndPressure.Click
+    Private Sub TextBox_EndPressure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_EndPressure.Click
         TextBox_EndPressure.SelectAll()
     End Sub
 
-    Private Sub TextBox_ValveWeightMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_ValveWeight.Click
+    Private Sub TextBox_ValveWeight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_ValveWeight.Click
         TextBox_ValveWeight.SelectAll()
     End Sub
 
-    Private Sub TextBox_ManifoldWeightMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_ManifoldWeight.Click
+    Private Sub TextBox_ManifoldWeight_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_ManifoldWeight.Click
         TextBox_ManifoldWeight.SelectAll()
     End Sub
 #End Region
@@ -449,12 +449,12 @@ Public Class Main
 #End Region
 
 #Region "RadioButton Material Events"
-    Private Sub RadioButton_MainAluminium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Aluminium.Click
+    Private Sub RadioButton_Aluminium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Aluminium.Click
         Call SetMetalDensity()
         Call SetMetal()
     End Sub
 
-    Private Sub RadioButton_MainSteel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Steel.Click
+    Private Sub RadioButton_Steel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Steel.Click
         Call SetMetalDensity()
         Call SetMetal()
     End Sub
